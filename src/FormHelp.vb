@@ -1,0 +1,2 @@
+Public Class FormHelp
+End Class
