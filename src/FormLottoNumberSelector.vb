@@ -43,7 +43,7 @@ criteria:
                 End If
                 If TextBoxExcludeNumber.Text <> "" Then
                     On Error GoTo conditions
-                    If Int(TextBoxExcludeNumber.Text) < 0 Or Int(TextBoxExcludeNumber.Text) > 49 Then
+                    If Int(TextBoxExcludeNumber.Text) <= 0 Or Int(TextBoxExcludeNumber.Text) > 49 Then
                         MsgBox("The number in Excluded Number Box is not acceptable. It should be 1 to 49")
                         Exit Sub
                     ElseIf TextBoxExcludeNumber.Text = TextBoxIncludeNumber.Text Then
@@ -250,6 +250,7 @@ at1:
             If combination4 = combination5 Then
                 GoTo at1
             End If
+        End If
             If combination3 = combination5 Or combination3 = combination4 Then
 at2:
                 combination3 = Combinations(Int(Rnd(1) * (combination - 1)))
@@ -271,7 +272,6 @@ at4:
                     GoTo at4
                 End If
             End If
-        End If
         ' combination5 and fifth go to the top row of the results group and combination1 and twin
         ' to the bottom, so the highest count shows first.
         TextBoxCombination1.Text = combination1
