@@ -36,8 +36,9 @@ Partial Class FormHelp
         Me.TextBoxHelp.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBoxHelp.Size = New System.Drawing.Size(437, 455)
         Me.TextBoxHelp.TabIndex = 0
+        Me.TextBoxHelp.TabStop = False
         Me.TextBoxHelp.Text = "Lottery: 649 draws tickets of six numbers, Max tickets of seven numbers, each from 1 to 49." & vbCrLf & vbCrLf &
-            "Combinations: how many tickets are drawn at random." & vbCrLf & vbCrLf &
+            "Combinations: sets how many tickets are drawn at random: one more than the number chosen." & vbCrLf & vbCrLf &
             "Included Number: a number from 1 to 49 that is put in every ticket. Leave it empty for none." & vbCrLf & vbCrLf &
             "Excluded Number: a number from 1 to 49 that is kept out of every ticket. Leave it empty for none. It must differ from the included number." & vbCrLf & vbCrLf &
             "Select from: draws the tickets and shows the five most repeated under Selected Numbers, each with the number of times it was drawn, the highest count in the top row. A count of 1 means no repeat: that row shows a ticket picked at random." & vbCrLf & vbCrLf &
