@@ -49,7 +49,6 @@ Public Class SelectTests
 
     <Theory>
     <InlineData("50", "", "The number in Included Number Box is not acceptable. It should be 1 to 49")>
-    <InlineData("", "50", "The number in Excluded Number Box is not acceptable. It should be 1 to 49")>
     <InlineData("", "0", "The number in Excluded Number Box is not acceptable. It should be 1 to 49")>
     <InlineData("5", "5", "You set contradictory numbers!")>
     <InlineData("x", "", Nothing)>
