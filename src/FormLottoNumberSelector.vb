@@ -46,7 +46,7 @@ criteria:
                     If Int(TextBoxExcludeNumber.Text) <= 0 Or Int(TextBoxExcludeNumber.Text) > 49 Then
                         MsgBox("The number in Excluded Number Box is not acceptable. It should be 1 to 49")
                         Exit Sub
-                    ElseIf TextBoxExcludeNumber.Text = TextBoxIncludeNumber.Text Then
+                    ElseIf TextBoxIncludeNumber.Text <> "" AndAlso Int(TextBoxExcludeNumber.Text) = Int(TextBoxIncludeNumber.Text) Then
                         MsgBox("You set contradictory numbers!")
                         GoTo conditions
                     ElseIf Numbers(j) = Int(TextBoxExcludeNumber.Text) Then
@@ -99,10 +99,10 @@ criteria:
         Dim prevfour As Integer = 1
         Dim prevfourth As Integer = 1
         Dim mean As Integer
-        ' The two scans split the sorted list at mean. With 100 the list has 101 entries (0 to
-        ' 100) and mean is Int(49.5) = 49, so one scan covers 49 up to 100 and the other 49 down
-        ' to 0.
-        mean = Int((combination - 1) / 2)
+        ' The two scans split the sorted list at mean, the first entry of the run that holds the
+        ' middle entry Int((combination - 1) / 2), so no run is counted in two parts. One scan
+        ' covers mean up to combination and the other mean down to 0, where mean itself counts 1.
+        mean = Array.IndexOf(Combinations, Combinations(Int((combination - 1) / 2)))
         For k = mean To combination - 1
             Combinationtmp = Combinations(k)
             w = 1
@@ -111,10 +111,12 @@ criteria:
                 If Number2 = Combinationtmp Then
                     w = w + 1
                     ' Every count starts at 1, meaning no repeat seen. A run count enters at twin
-                    ' and climbs past each slot it beats, and the slots it passes get their
-                    ' earlier values back from the prev and temp variables. The largest count
-                    ' therefore ends in fifth and combination5. This runs on every increment of w,
-                    ' not once per run.
+                    ' and climbs past each slot it beats. A passed slot whose count was w - 1 takes
+                    ' the ticket of the slot above it, so those tickets move down and the lowest
+                    ' drops out; a passed slot with a lower count, which lies below the slot that
+                    ' the same run took at w - 1, keeps its own. The largest count therefore ends
+                    ' in fifth and combination5. This runs on every increment of w, not once per
+                    ' run.
                     If w > twin Then
                         prevtwin = twin
                         twin = w
@@ -127,7 +129,7 @@ criteria:
                         twin = prevtwin
                         temp2 = combination2
                         combination2 = combination1
-                        combination1 = temp1
+                        combination1 = If(prevtwin = w - 1, temp2, temp1)
                     End If
                     If thir > four Then
                         prevfour = four
@@ -135,7 +137,7 @@ criteria:
                         thir = prevthir
                         temp3 = combination3
                         combination3 = combination2
-                        combination2 = temp2
+                        combination2 = If(prevthir = w - 1, temp3, temp2)
                     End If
                     If four > fourth Then
                         prevfourth = fourth
@@ -143,13 +145,13 @@ criteria:
                         four = prevfour
                         temp4 = combination4
                         combination4 = combination3
-                        combination3 = temp3
+                        combination3 = If(prevfour = w - 1, temp4, temp3)
                     End If
                     If fourth > fifth Then
                         fifth = fourth
                         fourth = prevfourth
-                        combination5 = combination4
-                        combination4 = temp4
+                        combination4 = If(prevfourth = w - 1, combination5, temp4)
+                        combination5 = Combinationtmp
                     End If
                 End If
                 If Number2 <> Combinationtmp Then
@@ -179,7 +181,7 @@ criteria:
                         twin = prevtwin
                         temp2 = combination2
                         combination2 = combination1
-                        combination1 = temp1
+                        combination1 = If(prevtwin = w - 1, temp2, temp1)
                     End If
                     If thir > four Then
                         prevfour = four
@@ -187,7 +189,7 @@ criteria:
                         thir = prevthir
                         temp3 = combination3
                         combination3 = combination2
-                        combination2 = temp2
+                        combination2 = If(prevthir = w - 1, temp3, temp2)
                     End If
                     If four > fourth Then
                         prevfourth = fourth
@@ -195,13 +197,13 @@ criteria:
                         four = prevfour
                         temp4 = combination4
                         combination4 = combination3
-                        combination3 = temp3
+                        combination3 = If(prevfour = w - 1, temp4, temp3)
                     End If
                     If fourth > fifth Then
                         fifth = fourth
                         fourth = prevfourth
-                        combination5 = combination4
-                        combination4 = temp4
+                        combination4 = If(prevfourth = w - 1, combination5, temp4)
+                        combination5 = Combinationtmp
                     End If
                 End If
                 If Number2 <> Combinationtmp Then
@@ -242,8 +244,8 @@ criteria:
                 End If
             End If
         End If
-        ' The ladder and the random fills can leave the same ticket in two slots. Each lower slot
-        ' is redrawn until it differs from the ones above it.
+        ' The random fills can leave the same ticket in two slots. Each lower slot is redrawn until
+        ' it differs from the ones above it.
         If combination4 = combination5 Then
 at1:
             combination4 = Combinations(Int(Rnd(1) * (combination - 1)))
@@ -284,14 +286,14 @@ at4:
         TextBoxFourthMost.Text = fourth
         TextBoxCombination5.Text = combination5
         TextBoxFifthMost.Text = fifth
-' Reached after normal completion as well as on a conversion error. Only a text of exactly one
-' space gives a message here.
+' Reached after normal completion as well as on a conversion error. A text that is not a number
+' gives a message here.
 conditions:
-        If TextBoxIncludeNumber.Text = " " Then
+        If TextBoxIncludeNumber.Text <> "" And Not IsNumeric(TextBoxIncludeNumber.Text) Then
             TextBoxIncludeNumber.Text = ""
             MsgBox("The number in Included Number Box is not acceptable. It should be 1 to 49")
         End If
-        If TextBoxExcludeNumber.Text = " " Then
+        If TextBoxExcludeNumber.Text <> "" And Not IsNumeric(TextBoxExcludeNumber.Text) Then
             TextBoxExcludeNumber.Text = ""
             MsgBox("The number in Excluded Number Box is not acceptable. It should be 1 to 49")
         End If
@@ -332,9 +334,8 @@ conditions:
             Clipboard.Clear()
         End If
 here:
-        ' Also reached after a successful copy; the message depends only on TextBoxCombination4
-        ' being empty.
-        If TextBoxCombination4.Text = String.Empty Then
+        ' Also reached after a successful copy; the message shows only when copying failed.
+        If Err.Number <> 0 Then
             MsgBox("There was an error!")
         End If
     End Sub

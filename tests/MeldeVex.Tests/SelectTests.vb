@@ -50,16 +50,15 @@ Public Class SelectTests
     <Theory>
     <InlineData("50", "", "The number in Included Number Box is not acceptable. It should be 1 to 49")>
     <InlineData("", "0", "The number in Excluded Number Box is not acceptable. It should be 1 to 49")>
-    <InlineData("5", "5", "You set contradictory numbers!")>
-    <InlineData("x", "", Nothing)>
-    <InlineData(" ", "", "The number in Included Number Box is not acceptable. It should be 1 to 49")>
+    <InlineData("5", "05", "You set contradictory numbers!")>
+    <InlineData("x", "", "The number in Included Number Box is not acceptable. It should be 1 to 49")>
     Sub WrongNumbersShowTheirMessageAndNoResult(include As String, exclude As String, message As String)
         Using form = Shown()
             Find(form, "TextBoxIncludeNumber").Text = include
             Find(form, "TextBoxExcludeNumber").Text = exclude
-            Assert.Equal(If(message Is Nothing, {}, {message}), Click(form, "ButtonSelect"))
+            Assert.Equal({message}, Click(form, "ButtonSelect"))
             Assert.Equal("", Find(form, "TextBoxCombination5").Text)
-            Assert.Equal(If(include = " ", "", include), Find(form, "TextBoxIncludeNumber").Text)
+            Assert.Equal(If(IsNumeric(include), include, ""), Find(form, "TextBoxIncludeNumber").Text)
         End Using
     End Sub
 End Class

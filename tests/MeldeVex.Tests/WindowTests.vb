@@ -22,9 +22,11 @@ Public Class WindowTests
     End Sub
 
     <Fact>
-    Sub CopyWithNoResultsShowsAnError()
+    Sub CopyWithNoResultsClearsTheClipboard()
         Using form = Shown()
-            Assert.Equal({"There was an error!"}, Click(form, "ButtonCopy"))
+            Clipboard.SetText("earlier text")
+            Assert.Empty(Click(form, "ButtonCopy"))
+            Assert.Equal("", Clipboard.GetText())
         End Using
     End Sub
 
