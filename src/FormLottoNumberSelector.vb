@@ -1,7 +1,7 @@
 Public Class FormLottoNumberSelector
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormLottoNumberSelector_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles ButtonSelect.Click
+    Private Sub ButtonSelect_Click(sender As Object, e As EventArgs) Handles ButtonSelect.Click
         Dim combination As Integer = Int(ComboBoxNumberOfCombination.Text)
         Dim Numbers() As Integer
         Dim numberOfSelection As Integer
@@ -298,7 +298,7 @@ conditions:
             MsgBox("The number in Excluded Number Box is not acceptable. It should be 1 to 49")
         End If
     End Sub
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles ButtonClear.Click
+    Private Sub ButtonClear_Click(sender As Object, e As EventArgs) Handles ButtonClear.Click
         TextBoxCombination1.Text = ""
         TextBoxCombination2.Clear()
         TextBoxCombination3.Clear()
@@ -313,7 +313,7 @@ conditions:
     ''' <summary>
     ''' End stops the program at once, and form closing events do not run.
     ''' </summary>
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles ButtonEnd.Click
+    Private Sub ButtonEnd_Click(sender As Object, e As EventArgs) Handles ButtonEnd.Click
         End
     End Sub
     Private Sub LabelAbout_Click(sender As Object, e As EventArgs) Handles LabelAbout.Click
