@@ -9,7 +9,7 @@ Public Class FormLottoNumberSelector
         ' The bound is inclusive, so choosing 100 draws 101 tickets.
         Dim Combinations(combination) As String
         Dim selectedcombination As String = String.Empty
-        Dim Number2 As String
+        Dim comparedCombination As String
         Dim selectednumber As Integer
         Dim i, j As Integer
         If ComboBoxLottery.Text = "649" Then
@@ -107,8 +107,8 @@ criteria:
             Combinationtmp = Combinations(k)
             w = 1
             For l = k + 1 To combination
-                Number2 = Combinations(l)
-                If Number2 = Combinationtmp Then
+                comparedCombination = Combinations(l)
+                If comparedCombination = Combinationtmp Then
                     w = w + 1
                     ' Every count starts at 1, meaning no repeat seen. A run count enters at twin
                     ' and climbs past each slot it beats. A passed slot whose count was w - 1 takes
@@ -154,7 +154,7 @@ criteria:
                         combination5 = Combinationtmp
                     End If
                 End If
-                If Number2 <> Combinationtmp Then
+                If comparedCombination <> Combinationtmp Then
                     Exit For
                 End If
             Next l
@@ -166,8 +166,8 @@ criteria:
             Combinationtmp = Combinations(m)
             w = 1
             For l = m - 1 To 0 Step -1
-                Number2 = Combinations(l)
-                If Number2 = Combinationtmp Then
+                comparedCombination = Combinations(l)
+                If comparedCombination = Combinationtmp Then
                     w = w + 1
                     If w > twin Then
                         prevtwin = twin
@@ -206,7 +206,7 @@ criteria:
                         combination5 = Combinationtmp
                     End If
                 End If
-                If Number2 <> Combinationtmp Then
+                If comparedCombination <> Combinationtmp Then
                     Exit For
                 End If
             Next l
